@@ -5,7 +5,7 @@
 ' tabs, all in layer 0.
 Public Class Document
 
-	Const InitMs As Integer = 200, MarkMs As Integer = 150, DelayMs As Integer = 100
+	Const InitMs As Integer = 300, MarkMs As Integer = 200, DelayMs As Integer = 150
 
 	Dim Job As New List(Of List(Of String))
 	Dim Status As Integer
