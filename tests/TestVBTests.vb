@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports TestVBProgect
-Imports Xunit
-
 ' Drives the program's own form, shown as the program shows it; its Load creates the marking
 ' server with CreateObject, which finds the stand-in from stubs/. All in one class: Mono's
 ' Windows Forms is not thread-safe, and xunit runs one class's tests one after another.
@@ -64,6 +60,14 @@ Public Class TestVBTests
 		WaitFor("Waiting for start")
 	End Sub
 
+	' Once a batch has ended, Enable and Browse are back on, Mark and Abort off.
+	Private Sub AssertBatchOver()
+		Assert.True(Form.Enable.Enabled)
+		Assert.True(Form.LoadLazDoc.Enabled)
+		Assert.False(Form.Abort.Enabled)
+		Assert.False(Form.MarkCmd.Enabled)
+	End Sub
+
 	<Fact>
 	Public Sub StartsWithOnlyBrowseEnabled()
 		Assert.Equal("Sample VB Program using ProLase Server", Form.Text)
@@ -120,10 +124,7 @@ Public Class TestVBTests
 			If Part < 100 Then WaitFor("Waiting for start")
 		Next
 		WaitFor("Finished Mark")
-		Assert.True(Form.Enable.Enabled)
-		Assert.True(Form.LoadLazDoc.Enabled)
-		Assert.False(Form.Abort.Enabled)
-		Assert.False(Form.MarkCmd.Enabled)
+		AssertBatchOver()
 		Assert.Contains("marked 'ABC' (part 100 of 100)", Output.ToString())
 	End Sub
 
@@ -133,10 +134,7 @@ Public Class TestVBTests
 		EnableBatch()
 		Form.Abort.PerformClick()
 		WaitFor("Abort")
-		Assert.True(Form.Enable.Enabled)
-		Assert.True(Form.LoadLazDoc.Enabled)
-		Assert.False(Form.Abort.Enabled)
-		Assert.False(Form.MarkCmd.Enabled)
+		AssertBatchOver()
 	End Sub
 
 	<Fact>
