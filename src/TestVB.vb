@@ -34,9 +34,8 @@ Friend Class TestVB
 		' Polling stops here; only Enable restarts it.
 		Timer1.Enabled = False
         CommonDialog1Open.FileName = "*.laz"
-		CommonDialog1Open.ShowDialog()
+		If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
-		' The dialog result is ignored, so loading runs with whatever name the dialog holds.
 		If ProLaseObject.dLoadLazDocument(CommonDialog1Open.FileName) = False Then
 			MarkStatus.Text = "Load Error"
 		Else

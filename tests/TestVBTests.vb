@@ -89,9 +89,9 @@ Public Class TestVBTests
 	End Sub
 
 	<Fact>
-	Public Sub BrowseCancelledIsALoadError()
+	Public Sub BrowseCancelledLoadsNothing()
 		Browse(Nothing)
-		Assert.Equal("Load Error", Form.MarkStatus.Text)
+		Assert.Equal("Status:", Form.MarkStatus.Text)
 		Assert.False(Form.Enable.Enabled)
 		Assert.Equal("Nothing Loaded...", Form.JobFile.Text)
 	End Sub
