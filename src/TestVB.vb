@@ -1,7 +1,7 @@
 Friend Class TestVB
 
 	Dim ProLaseObject As Object
-	Dim X As Short
+	Dim Status As Short
 
 	Private Sub TestVB_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -76,37 +76,37 @@ Friend Class TestVB
 
 	Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
 
-        X = ProLaseObject.mMarkStatus
+        Status = ProLaseObject.mMarkStatus
 
-		If X = 0 Then  ' See if status is 0
+		If Status = 0 Then  ' See if status is 0
 			MarkStatus.Text = "Standby"
 		End If
-		If X = 1 Then  ' See if status is 1
+		If Status = 1 Then  ' See if status is 1
 			MarkStatus.Text = "Initializing"
 		End If
-		If X = 2 Then  ' See if status is 2
+		If Status = 2 Then  ' See if status is 2
 			MarkStatus.Text = "Waiting for start"
 		End If
-		If X = 3 Then  ' See if status is 3
+		If Status = 3 Then  ' See if status is 3
 			MarkStatus.Text = "Marking"
 		End If
-		If X = 4 Then  ' See if status is 4
+		If Status = 4 Then  ' See if status is 4
 			MarkStatus.Text = "Post Mark Delay"
 		End If
-		If X = 10 Then  ' See if status is 10
+		If Status = 10 Then  ' See if status is 10
 			MarkStatus.Text = "Finished Mark"
 		End If
 		' Unlisted values, such as 5 to 9 or 11 to 50, leave the previous status text showing.
-		If X > 50 Then  ' See if status is above 50
+		If Status > 50 Then  ' See if status is above 50
 			MarkStatus.Text = "Abort"
 		End If
-		If X = 2 Then
+		If Status = 2 Then
 			MarkCmd.Enabled = True
 		Else
 			MarkCmd.Enabled = False
 		End If
 		' Status 1 to 4 counts as a running batch; any other value re-enables Enable and Browse.
-		If X > 0 And X < 5 Then
+		If Status > 0 And Status < 5 Then
 			Enable.Enabled = False
 			Abort.Enabled = True
 		Else
